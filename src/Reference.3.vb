@@ -1102,6 +1102,19 @@ Public Class Respuesta
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class EstatusLote
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub MarcaChequesDevolucionesCompletedEventHandler(ByVal sender As Object, ByVal e As MarcaChequesDevolucionesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1138,6 +1151,10 @@ Public Class MarcaChequesDevolucionesCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ExecuteDataSetCompletedEventHandler(ByVal sender As Object, ByVal e As ExecuteDataSetCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1162,6 +1179,10 @@ Public Class ExecuteDataSetCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ActualizaTicketCompletedEventHandler(ByVal sender As Object, ByVal e As ActualizaTicketCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1201,6 +1222,10 @@ Public Class ActualizaTicketCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtieneParametrosPeticionCompletedEventHandler(ByVal sender As Object, ByVal e As ObtieneParametrosPeticionCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1249,6 +1274,10 @@ Public Class ObtieneParametrosPeticionCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetCamaraPresentadaCompletedEventHandler(ByVal sender As Object, ByVal e As GetCamaraPresentadaCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1270,6 +1299,10 @@ Public Class GetCamaraPresentadaCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As GetRemesasCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1295,6 +1328,10 @@ Public Class GetRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetExtemporaneosCompletedEventHandler(ByVal sender As Object, ByVal e As GetExtemporaneosCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1316,6 +1353,10 @@ Public Class GetExtemporaneosCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Rep_GetMayoresCompletedEventHandler(ByVal sender As Object, ByVal e As Rep_GetMayoresCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1341,6 +1382,10 @@ Public Class Rep_GetMayoresCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Rep_GetIncompletosCompletedEventHandler(ByVal sender As Object, ByVal e As Rep_GetIncompletosCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1362,6 +1407,10 @@ Public Class Rep_GetIncompletosCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RutaImagenRemesaURLCheck21CompletedEventHandler(ByVal sender As Object, ByVal e As RutaImagenRemesaURLCheck21CompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1387,6 +1436,10 @@ Public Class RutaImagenRemesaURLCheck21CompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ContestaImagenRemesaURLCheck21CompletedEventHandler(ByVal sender As Object, ByVal e As ContestaImagenRemesaURLCheck21CompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1418,6 +1471,10 @@ Public Class ContestaImagenRemesaURLCheck21CompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetDetalleLotesXScurusalCompletedEventHandler(ByVal sender As Object, ByVal e As GetDetalleLotesXScurusalCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1444,6 +1501,10 @@ Public Class GetDetalleLotesXScurusalCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetDetalleLotesXScurusalRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As GetDetalleLotesXScurusalRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1467,6 +1528,10 @@ Public Class GetDetalleLotesXScurusalRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub TraeLotesHijosRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As TraeLotesHijosRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1488,6 +1553,10 @@ Public Class TraeLotesHijosRemesasCompletedEventArgs
         End Get
     End Property
 End Class 
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ArchivosGeneradosXLoteCompletedEventHandler(ByVal sender As Object, ByVal e As ArchivosGeneradosXLoteCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),
@@ -1516,6 +1585,10 @@ Public Class ArchivosGeneradosXLoteCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ArchivosGeneradosXLoteRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As ArchivosGeneradosXLoteRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1539,6 +1612,10 @@ Public Class ArchivosGeneradosXLoteRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetDocumentosSucursalCompletedEventHandler(ByVal sender As Object, ByVal e As GetDocumentosSucursalCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1560,6 +1637,10 @@ Public Class GetDocumentosSucursalCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetDocumentosSucursalGeneracionCompletedEventHandler(ByVal sender As Object, ByVal e As GetDocumentosSucursalGeneracionCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1591,6 +1672,10 @@ Public Class GetDocumentosSucursalGeneracionCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetDocumentosFechaCompletedEventHandler(ByVal sender As Object, ByVal e As GetDocumentosFechaCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1612,6 +1697,10 @@ Public Class GetDocumentosFechaCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetExtemporaneosFechaCompletedEventHandler(ByVal sender As Object, ByVal e As GetExtemporaneosFechaCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1637,6 +1726,10 @@ Public Class GetExtemporaneosFechaCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetDocumentosNoCompensablesFechaCompletedEventHandler(ByVal sender As Object, ByVal e As GetDocumentosNoCompensablesFechaCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1658,6 +1751,10 @@ Public Class GetDocumentosNoCompensablesFechaCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ModificaEstadoLotesSucursalCompletedEventHandler(ByVal sender As Object, ByVal e As ModificaEstadoLotesSucursalCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1686,6 +1783,10 @@ Public Class ModificaEstadoLotesSucursalCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ModificaEstadoLotesSucursalRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As ModificaEstadoLotesSucursalRemesasCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _

@@ -10,6 +10,10 @@ Imports System.Xml.Serialization
 
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub InsColaTrabajoCompletedEventHandler(ByVal sender As Object, ByVal e As InsColaTrabajoCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -49,6 +53,10 @@ Public Partial Class InsColaTrabajoCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub BuscaColaTrabajoCompletedEventHandler(ByVal sender As Object, ByVal e As BuscaColaTrabajoCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -79,6 +87,10 @@ Public Partial Class BuscaColaTrabajoCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ActualizaColaTrabajoCompletedEventHandler(ByVal sender As Object, ByVal e As ActualizaColaTrabajoCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -102,6 +114,10 @@ Public Partial Class ActualizaColaTrabajoCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub SaveDataImagesChequesCompletedEventHandler(ByVal sender As Object, ByVal e As SaveDataImagesChequesCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -143,6 +159,10 @@ Public Partial Class SaveDataImagesChequesCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetReportsRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As GetReportsRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -168,6 +188,10 @@ Public Partial Class GetReportsRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetMicrCompletedEventHandler(ByVal sender As Object, ByVal e As GetMicrCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -191,6 +215,10 @@ Public Partial Class GetMicrCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub UpdateDataImagesRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateDataImagesRemesasCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -238,6 +266,10 @@ Public Partial Class UpdateDataImagesRemesasCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub UpdateDataImagesChequesCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateDataImagesChequesCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -306,6 +338,10 @@ Public Partial Class UpdateDataImagesChequesCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetDocumentosSucursalGeneracionRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As GetDocumentosSucursalGeneracionRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -329,6 +365,10 @@ Public Partial Class GetDocumentosSucursalGeneracionRemesasCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetDocumentosSucursalGeneracionRemesasXLoteCompletedEventHandler(ByVal sender As Object, ByVal e As GetDocumentosSucursalGeneracionRemesasXLoteCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -356,6 +396,10 @@ Public Partial Class GetDocumentosSucursalGeneracionRemesasXLoteCompletedEventAr
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub DeleteDataImagesCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteDataImagesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -379,6 +423,10 @@ Public Partial Class DeleteDataImagesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub DeleteDataImagesRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteDataImagesRemesasCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -406,6 +454,10 @@ Public Partial Class DeleteDataImagesRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub DeleteDataImagesXLoteCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteDataImagesXLoteCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -429,6 +481,10 @@ Public Partial Class DeleteDataImagesXLoteCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetInfoLoteRemesaCompletedEventHandler(ByVal sender As Object, ByVal e As GetInfoLoteRemesaCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -455,6 +511,10 @@ Public Partial Class GetInfoLoteRemesaCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetChequesXLoteCompletedEventHandler(ByVal sender As Object, ByVal e As GetChequesXLoteCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -477,6 +537,10 @@ Public Partial Class GetChequesXLoteCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ModificaConfParametrosCompletedEventHandler(ByVal sender As Object, ByVal e As ModificaConfParametrosCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -504,6 +568,10 @@ Public Partial Class ModificaConfParametrosCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub getTipoDocDescCompletedEventHandler(ByVal sender As Object, ByVal e As getTipoDocDescCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -527,6 +595,10 @@ Public Partial Class getTipoDocDescCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub InsertaTEICompletedEventHandler(ByVal sender As Object, ByVal e As InsertaTEICompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -566,6 +638,10 @@ Public Partial Class InsertaTEICompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Get_SucursalesCompletedEventHandler(ByVal sender As Object, ByVal e As Get_SucursalesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -591,6 +667,10 @@ Public Partial Class Get_SucursalesCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RepTEIvsDIGCompletedEventHandler(ByVal sender As Object, ByVal e As RepTEIvsDIGCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -613,6 +693,10 @@ Public Partial Class RepTEIvsDIGCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub RepTEIvsDIG_ConCompletedEventHandler(ByVal sender As Object, ByVal e As RepTEIvsDIG_ConCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -640,6 +724,10 @@ Public Partial Class RepTEIvsDIG_ConCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub InsertaArchivosSFCompletedEventHandler(ByVal sender As Object, ByVal e As InsertaArchivosSFCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -662,6 +750,10 @@ Public Partial Class InsertaArchivosSFCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ConsultaArchivosSFCompletedEventHandler(ByVal sender As Object, ByVal e As ConsultaArchivosSFCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -689,6 +781,10 @@ Public Partial Class ConsultaArchivosSFCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ActualizaArchivosSFCompletedEventHandler(ByVal sender As Object, ByVal e As ActualizaArchivosSFCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -712,6 +808,10 @@ Public Partial Class ActualizaArchivosSFCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub DelArchivosEnviadosSFCompletedEventHandler(ByVal sender As Object, ByVal e As DelArchivosEnviadosSFCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -738,6 +838,10 @@ Public Partial Class DelArchivosEnviadosSFCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetKeysPlazaSucursalCompletedEventHandler(ByVal sender As Object, ByVal e As GetKeysPlazaSucursalCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -760,6 +864,10 @@ Public Partial Class GetKeysPlazaSucursalCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetKeysCompletedEventHandler(ByVal sender As Object, ByVal e As GetKeysCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -785,6 +893,10 @@ Public Partial Class GetKeysCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Consulta_DMRepSobDetCompletedEventHandler(ByVal sender As Object, ByVal e As Consulta_DMRepSobDetCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -825,6 +937,10 @@ Public Partial Class Consulta_DMRepSobDetCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Consulta_DMRepFalCompletedEventHandler(ByVal sender As Object, ByVal e As Consulta_DMRepFalCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -860,6 +976,10 @@ Public Partial Class Consulta_DMRepFalCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Consulta_DMRepFalDetCompletedEventHandler(ByVal sender As Object, ByVal e As Consulta_DMRepFalDetCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -889,6 +1009,10 @@ Public Partial Class Consulta_DMRepFalDetCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Consulta_DMRepRevCompletedEventHandler(ByVal sender As Object, ByVal e As Consulta_DMRepRevCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -924,6 +1048,10 @@ Public Partial Class Consulta_DMRepRevCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Consulta_DMRepRevDetCompletedEventHandler(ByVal sender As Object, ByVal e As Consulta_DMRepRevDetCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -955,6 +1083,10 @@ Public Partial Class Consulta_DMRepRevDetCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Consulta_DMRepDetCompletedEventHandler(ByVal sender As Object, ByVal e As Consulta_DMRepDetCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -984,6 +1116,10 @@ Public Partial Class Consulta_DMRepDetCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Consulta_DMRepDet1CompletedEventHandler(ByVal sender As Object, ByVal e As Consulta_DMRepDet1CompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1019,6 +1155,10 @@ Public Partial Class Consulta_DMRepDet1CompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ConsultaDM_RepTotRemesaCompletedEventHandler(ByVal sender As Object, ByVal e As ConsultaDM_RepTotRemesaCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1044,6 +1184,10 @@ Public Partial Class ConsultaDM_RepTotRemesaCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Consulta_DMRepRemesaCompletedEventHandler(ByVal sender As Object, ByVal e As Consulta_DMRepRemesaCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1067,6 +1211,10 @@ Public Partial Class Consulta_DMRepRemesaCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ConsultaDMRemesa_DetalleCompletedEventHandler(ByVal sender As Object, ByVal e As ConsultaDMRemesa_DetalleCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _

@@ -4,6 +4,10 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ConsultaDMRemesa_Detalle1CompletedEventHandler(ByVal sender As Object, ByVal e As ConsultaDMRemesa_Detalle1CompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -43,6 +47,10 @@ Partial Public Class ConsultaDMRemesa_Detalle1CompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub Consulta_SizeChequesCompletedEventHandler(ByVal sender As Object, ByVal e As Consulta_SizeChequesCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -67,6 +75,10 @@ Partial Public Class Consulta_SizeChequesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub UpdateChequeTransCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateChequeTransCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -93,6 +105,10 @@ Partial Public Class UpdateChequeTransCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetCatBancosCompletedEventHandler(ByVal sender As Object, ByVal e As GetCatBancosCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -116,6 +132,10 @@ Partial Public Class GetCatBancosCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub InsArchTranC21_DetalleCompletedEventHandler(ByVal sender As Object, ByVal e As InsArchTranC21_DetalleCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -147,6 +167,10 @@ Partial Public Class InsArchTranC21_DetalleCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub UpArchivosTransmisionC21CompletedEventHandler(ByVal sender As Object, ByVal e As UpArchivosTransmisionC21CompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -177,6 +201,10 @@ Partial Public Class UpArchivosTransmisionC21CompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ActualizaImportesCompletedEventHandler(ByVal sender As Object, ByVal e As ActualizaImportesCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -201,6 +229,10 @@ Partial Public Class ActualizaImportesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_ActConDevCompletedEventHandler(ByVal sender As Object, ByVal e As PC_ActConDevCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -239,6 +271,10 @@ Partial Public Class PC_ActConDevCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_ActPlazaCompletedEventHandler(ByVal sender As Object, ByVal e As PC_ActPlazaCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -271,6 +307,10 @@ Partial Public Class PC_ActPlazaCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_ActSucursalCompletedEventHandler(ByVal sender As Object, ByVal e As PC_ActSucursalCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -302,6 +342,10 @@ Partial Public Class PC_ActSucursalCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_DelLotDigCompletedEventHandler(ByVal sender As Object, ByVal e As PC_DelLotDigCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -336,6 +380,10 @@ Partial Public Class PC_DelLotDigCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetChequesCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetChequesCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -367,6 +415,10 @@ Partial Public Class PC_GetChequesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetChequesResCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetChequesResCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -400,6 +452,10 @@ Partial Public Class PC_GetChequesResCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetImpCeroCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetImpCeroCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -432,6 +488,10 @@ Partial Public Class PC_GetImpCeroCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetDetLoteCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetDetLoteCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -462,6 +522,10 @@ Partial Public Class PC_GetDetLoteCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetDataMatchCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetDataMatchCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -495,6 +559,10 @@ Partial Public Class PC_GetDataMatchCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetDataMatchResCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetDataMatchResCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -526,6 +594,10 @@ Partial Public Class PC_GetDataMatchResCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetConDMCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetConDMCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -559,6 +631,10 @@ Partial Public Class PC_GetConDMCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetConDevCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetConDevCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -590,6 +666,10 @@ Partial Public Class PC_GetConDevCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetConDevResCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetConDevResCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -623,6 +703,10 @@ Partial Public Class PC_GetConDevResCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetDMRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetDMRemesasCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -653,6 +737,10 @@ Partial Public Class PC_GetDMRemesasCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetHistLoteCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetHistLoteCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -686,6 +774,10 @@ Partial Public Class PC_GetHistLoteCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetLotXSucCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetLotXSucCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -718,6 +810,10 @@ Partial Public Class PC_GetLotXSucCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetPaginasCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetPaginasCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -742,6 +838,10 @@ Partial Public Class PC_GetPaginasCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetPlazasCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetPlazasCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -768,6 +868,10 @@ Partial Public Class PC_GetPlazasCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetPlaXidCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetPlaXidCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -791,6 +895,10 @@ Partial Public Class PC_GetPlaXidCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetPlaZonCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetPlaZonCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -817,6 +925,10 @@ Partial Public Class PC_GetPlaZonCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetSucursalesCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetSucursalesCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -842,6 +954,10 @@ Partial Public Class PC_GetSucursalesCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetSucXidCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetSucXidCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -866,6 +982,10 @@ Partial Public Class PC_GetSucXidCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetTEICompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetTEICompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -899,6 +1019,10 @@ Partial Public Class PC_GetTEICompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetTEIResCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetTEIResCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -931,6 +1055,10 @@ Partial Public Class PC_GetTEIResCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetLotTrasCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetLotTrasCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -961,6 +1089,10 @@ Partial Public Class PC_GetLotTrasCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_InsPlazaCompletedEventHandler(ByVal sender As Object, ByVal e As PC_InsPlazaCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -994,6 +1126,10 @@ Partial Public Class PC_InsPlazaCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_InsSucursalCompletedEventHandler(ByVal sender As Object, ByVal e As PC_InsSucursalCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1026,6 +1162,10 @@ Partial Public Class PC_InsSucursalCompletedEventArgs
     End Property
 End Class
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_ActPagSucCompletedEventHandler(ByVal sender As Object, ByVal e As PC_ActPagSucCompletedEventArgs)
+
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1057,6 +1197,10 @@ Partial Public Class PC_ActPagSucCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_ActEstLotCompletedEventHandler(ByVal sender As Object, ByVal e As PC_ActEstLotCompletedEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _

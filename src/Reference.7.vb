@@ -6,6 +6,10 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_ActEstLotMinCompletedEventHandler(ByVal sender As Object, ByVal e As PC_ActEstLotMinCompletedEventArgs)
+
 ''' <summary>
 ''' Each class below wraps the untyped results array of one asynchronous web-service call and
 ''' exposes its elements as typed read-only properties. Every getter first calls
@@ -66,6 +70,10 @@ Public Class PC_ActEstLotMinCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetRptSucursalesCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetRptSucursalesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -106,6 +114,10 @@ Public Class PC_GetRptSucursalesCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetRptDiarioCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetRptDiarioCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -140,6 +152,10 @@ Public Class PC_GetRptDiarioCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetRptGlobalCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetRptGlobalCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -180,6 +196,10 @@ Public Class PC_GetRptGlobalCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_ActImpCeroCompletedEventHandler(ByVal sender As Object, ByVal e As PC_ActImpCeroCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -216,6 +236,10 @@ Public Class PC_ActImpCeroCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_GetDatLotesCompletedEventHandler(ByVal sender As Object, ByVal e As PC_GetDatLotesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -250,6 +274,10 @@ Public Class PC_GetDatLotesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub PC_InsConDevCompletedEventHandler(ByVal sender As Object, ByVal e As PC_InsConDevCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -301,6 +329,10 @@ Public Class PC_InsConDevCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetCatalogosRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As GetCatalogosRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -330,6 +362,10 @@ Public Class GetCatalogosRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetLotesHijosCompletedEventHandler(ByVal sender As Object, ByVal e As GetLotesHijosCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -356,6 +392,10 @@ Public Class GetLotesHijosCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub NuevoLoteRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As NuevoLoteRemesasCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -388,6 +428,10 @@ Public Class NuevoLoteRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub NuevoLoteRemesasXGrupoCompletedEventHandler(ByVal sender As Object, ByVal e As NuevoLoteRemesasXGrupoCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -417,6 +461,10 @@ Public Class NuevoLoteRemesasXGrupoCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ModificaLoteRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As ModificaLoteRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -444,6 +492,10 @@ Public Class ModificaLoteRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetInfoLoteRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As GetInfoLoteRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -469,6 +521,10 @@ Public Class GetInfoLoteRemesasCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub SaveDataImagesRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As SaveDataImagesRemesasCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -519,6 +575,10 @@ Public Class SaveDataImagesRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetRemesasXLoteCompletedEventHandler(ByVal sender As Object, ByVal e As GetRemesasXLoteCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -544,6 +604,10 @@ Public Class GetRemesasXLoteCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CapturaT7CompletedEventHandler(ByVal sender As Object, ByVal e As CapturaT7CompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -575,6 +639,10 @@ Public Class CapturaT7CompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ConsultaT7CompletedEventHandler(ByVal sender As Object, ByVal e As ConsultaT7CompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -600,6 +668,10 @@ Public Class ConsultaT7CompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetReceiptCompletedEventHandler(ByVal sender As Object, ByVal e As GetReceiptCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -628,6 +700,10 @@ Public Class GetReceiptCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ObtenLoginCompletedEventHandler(ByVal sender As Object, ByVal e As ObtenLoginCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -659,6 +735,10 @@ Public Class ObtenLoginCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ValidarTicketCifradoCompletedEventHandler(ByVal sender As Object, ByVal e As ValidarTicketCifradoCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -688,6 +768,10 @@ Public Class ValidarTicketCifradoCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub SIRHXUsrCompletedEventHandler(ByVal sender As Object, ByVal e As SIRHXUsrCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -713,6 +797,10 @@ Public Class SIRHXUsrCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub TransitaLoteCompletedEventHandler(ByVal sender As Object, ByVal e As TransitaLoteCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -742,6 +830,10 @@ Public Class TransitaLoteCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetInfoLoteCompletedEventHandler(ByVal sender As Object, ByVal e As GetInfoLoteCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -767,6 +859,10 @@ Public Class GetInfoLoteCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub NuevoLoteChequesCompletedEventHandler(ByVal sender As Object, ByVal e As NuevoLoteChequesCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -796,6 +892,10 @@ Public Class NuevoLoteChequesCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CierraLoteCompletedEventHandler(ByVal sender As Object, ByVal e As CierraLoteCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -821,6 +921,10 @@ Public Class CierraLoteCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CierraLoteRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As CierraLoteRemesasCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -850,6 +954,10 @@ Public Class CierraLoteRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub AbreLoteCompletedEventHandler(ByVal sender As Object, ByVal e As AbreLoteCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -875,6 +983,10 @@ Public Class AbreLoteCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub AbreLoteRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As AbreLoteRemesasCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -904,6 +1016,10 @@ Public Class AbreLoteRemesasCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub CierraLotesCompletedEventHandler(ByVal sender As Object, ByVal e As CierraLotesCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -929,6 +1045,10 @@ Public Class CierraLotesCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetLotesXFechaCompletedEventHandler(ByVal sender As Object, ByVal e As GetLotesXFechaCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -958,6 +1078,10 @@ Public Class GetLotesXFechaCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetLotesXFechaRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As GetLotesXFechaRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -983,6 +1107,10 @@ Public Class GetLotesXFechaRemesasCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetLotesXFechaGeneracionCompletedEventHandler(ByVal sender As Object, ByVal e As GetLotesXFechaGeneracionCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1012,6 +1140,10 @@ Public Class GetLotesXFechaGeneracionCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetLotesXFechaGeneracionRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As GetLotesXFechaGeneracionRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1037,6 +1169,10 @@ Public Class GetLotesXFechaGeneracionRemesasCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ModificaLoteChequesCompletedEventHandler(ByVal sender As Object, ByVal e As ModificaLoteChequesCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1066,6 +1202,10 @@ Public Class ModificaLoteChequesCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub getLoteFechaCompletedEventHandler(ByVal sender As Object, ByVal e As getLoteFechaCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1091,6 +1231,10 @@ Public Class getLoteFechaCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetLotesAbiertosCompletedEventHandler(ByVal sender As Object, ByVal e As GetLotesAbiertosCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
@@ -1120,6 +1264,10 @@ Public Class GetLotesAbiertosCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub UP_EstadoLoteCompletedEventHandler(ByVal sender As Object, ByVal e As UP_EstadoLoteCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1147,6 +1295,10 @@ Public Class UP_EstadoLoteCompletedEventArgs
 End Class
 
 '''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub GetArchivosGeneradosRemesasCompletedEventHandler(ByVal sender As Object, ByVal e As GetArchivosGeneradosRemesasCompletedEventArgs)
+
+'''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1172,6 +1324,10 @@ Public Class GetArchivosGeneradosRemesasCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0")>  _
+Public Delegate Sub ConsultaLotesUserIDXSucursalCompletedEventHandler(ByVal sender As Object, ByVal e As ConsultaLotesUserIDXSucursalCompletedEventArgs)
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.9032.0"),  _
