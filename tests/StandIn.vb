@@ -7,13 +7,18 @@ Public Class StandIn
     Public ReadOnly Url As String
 
     Public Sub New()
+        Dim port As Integer = FreePort()
+        service.Start("http://127.0.0.1:" & port & "/")
+        Url = "http://127.0.0.1:" & port & "/WsCheques.asmx"
+    End Sub
+
+    Public Shared Function FreePort() As Integer
         Dim probe As New TcpListener(IPAddress.Loopback, 0)
         probe.Start()
         Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
         probe.Stop()
-        service.Start("http://127.0.0.1:" & port & "/")
-        Url = "http://127.0.0.1:" & port & "/WsCheques.asmx"
-    End Sub
+        Return port
+    End Function
 
     Public Function Proxy() As WsCheques
         Return New WsCheques() With {.Url = Url}
@@ -28,3 +33,17 @@ Public Class StandIn
     End Sub
 
 End Class
+
+' What the tests read replies with: the stand-in's one DataSet row, and the args of an XCompleted event.
+Public Module Replies
+
+    Public Function Row(ByVal data As DataSet) As DataRow
+        Return data.Tables("Table").Rows(0)
+    End Function
+
+    Public Function Completed(Of T)(ByVal done As TaskCompletionSource(Of T)) As T
+        Assert.True(done.Task.Wait(20000))
+        Return done.Task.Result
+    End Function
+
+End Module

@@ -217,6 +217,7 @@ Public Class StandInService
                     If parameter.ParameterType.IsByRef Then response.Add(member)
                 Next
                 Dim importer As New XmlReflectionImporter(soap.RequestNamespace)
+                importer.IncludeTypes(GetType(WsCheques))
                 Dim requestName As String = If(String.IsNullOrEmpty(soap.RequestElementName), method.Name, soap.RequestElementName)
                 Dim responseName As String = If(String.IsNullOrEmpty(soap.ResponseElementName), method.Name & "Response", soap.ResponseElementName)
                 serializers(method) = {
