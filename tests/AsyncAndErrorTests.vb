@@ -1,14 +1,10 @@
 ' Job 19, the asynchronous calls (BeginX/EndX, XAsync with XCompleted, CancelAsync), then the
 ' error paths the jobs rest on.
 Public Class AsyncAndErrorTests
-    Implements IClassFixture(Of StandIn)
-
-    Private ReadOnly proxy As WsCheques
-    Private ReadOnly ticket As IDTicket = StandIn.Ticket()
-    Private ReadOnly day As New Date(2026, 12, 15)
+    Inherits StandInTests
 
     Public Sub New(ByVal standIn As StandIn)
-        proxy = standIn.Proxy()
+        MyBase.New(standIn)
     End Sub
 
     <Fact>

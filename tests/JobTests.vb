@@ -2,14 +2,10 @@
 ' every value given comes back where the stand-in puts it (a DataSet column, a property, a
 ' name=value pair, the sum of the whole numbers sent, or a ByRef slot).
 Public Class JobTests
-    Implements IClassFixture(Of StandIn)
-
-    Private ReadOnly proxy As WsCheques
-    Private ReadOnly ticket As IDTicket = StandIn.Ticket()
-    Private ReadOnly day As New Date(2026, 12, 15)
+    Inherits StandInTests
 
     Public Sub New(ByVal standIn As StandIn)
-        proxy = standIn.Proxy()
+        MyBase.New(standIn)
     End Sub
 
     <Fact>

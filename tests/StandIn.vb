@@ -34,6 +34,20 @@ Public Class StandIn
 
 End Class
 
+' A test class against the stand-in: its proxy, a ticket and a day to send.
+Public MustInherit Class StandInTests
+    Implements IClassFixture(Of StandIn)
+
+    Protected ReadOnly proxy As WsCheques
+    Protected ReadOnly ticket As IDTicket = StandIn.Ticket()
+    Protected ReadOnly day As New Date(2026, 12, 15)
+
+    Protected Sub New(ByVal standIn As StandIn)
+        proxy = standIn.Proxy()
+    End Sub
+
+End Class
+
 ' What the tests read replies with: the stand-in's one DataSet row, and the args of an XCompleted event.
 Public Module Replies
 

@@ -1,17 +1,14 @@
 ' Every operation of WsCheques, found by its SoapDocumentMethodAttribute, called with a distinct
 ' value in each parameter: finds a wrong name string, argument order or result index in any of them.
 Public Class SweepTests
-    Implements IClassFixture(Of StandIn)
-
-    Private ReadOnly standIn As StandIn
+    Inherits StandInTests
 
     Public Sub New(ByVal standIn As StandIn)
-        Me.standIn = standIn
+        MyBase.New(standIn)
     End Sub
 
     <Fact>
     Public Sub EveryOperationCompletesAndEchoesEachValueUnderItsParameterName()
-        Dim proxy As WsCheques = standIn.Proxy()
         Dim failures As New List(Of String)
         Dim operations = GetType(WsCheques).GetMethods().Where(Function(m) m.GetCustomAttribute(Of SoapDocumentMethodAttribute)() IsNot Nothing).ToList()
         For Each method As MethodInfo In operations
