@@ -3,6 +3,14 @@
 ' WsCheques proxy run on this machine. It learns the operations from the proxy (each method with
 ' SoapDocumentMethodAttribute), reads each request with XmlSerializer and answers from what the
 ' request carries: no per-operation code, no database, no canned answer.
+' The values sent are the simple parameters, the simple properties of a data-class parameter and
+' the element count of an array parameter; the ticket aside. The reply is, by the return type:
+' DataSet, one table "Table" with one row holding each value sent in a column of its name, and
+' UsrID from the ticket; a data class (or an array of one), its properties set from the values of
+' the same name and type; String, the name=value pairs joined by "&" (Byte(), their UTF-8 bytes);
+' Boolean, whether every parameter came with a value; Integer or Long, the sum of the whole
+' numbers sent. ByRef numbers come back plus one, a ticket with FechaHoraUltimoAcceso and a
+' Respuesta with DescripcionRespuesta set. An unknown SOAPAction or a missing ticket gets a fault.
 
 Public Module Program
 
