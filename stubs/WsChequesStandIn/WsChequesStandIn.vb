@@ -149,7 +149,7 @@ Public Class StandInService
     ' A ByRef value as it comes back: a number plus one, a data class stamped, anything else as sent.
     Private Shared Function ComeBack(ByVal value As Object, ByVal type As Type, ByVal operation As String) As Object
         If IsSimple(type) Then
-            If value IsNot Nothing AndAlso Not TypeOf value Is Boolean AndAlso value.GetType().IsPrimitive Then Return Convert.ChangeType(Convert.ToDecimal(value) + 1, type)
+            If IsNumber(value) Then Return Convert.ChangeType(Convert.ToDecimal(value) + 1, type)
             Return value
         End If
         If value Is Nothing Then value = Activator.CreateInstance(type)
@@ -204,8 +204,12 @@ Public Class StandInService
         Return TypeOf value Is Integer OrElse TypeOf value Is Long OrElse TypeOf value Is Short OrElse TypeOf value Is Byte
     End Function
 
+    Private Shared Function IsNumber(ByVal value As Object) As Boolean
+        Return IsWhole(value) OrElse TypeOf value Is Double OrElse TypeOf value Is Decimal
+    End Function
+
     Private Shared Function IsZero(ByVal value As Object) As Boolean
-        Return (IsWhole(value) OrElse TypeOf value Is Double OrElse TypeOf value Is Decimal) AndAlso Convert.ToDecimal(value) = 0
+        Return IsNumber(value) AndAlso Convert.ToDecimal(value) = 0
     End Function
 
     ' One serializer for the request element and one for the response element, built as the proxy
