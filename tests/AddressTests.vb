@@ -1,4 +1,4 @@
-' Job 1: the proxy's address and credentials rules (src/WsCheques.2.vb with
+' The proxy's address and credentials rules (src/WsCheques.UrlAndCredentials.vb with
 ' IsLocalFileSystemWebService in src/Reference.vb).
 Public Class AddressTests
 
