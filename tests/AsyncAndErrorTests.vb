@@ -1,4 +1,4 @@
-' Job 19, the asynchronous calls (BeginX/EndX, XAsync with XCompleted, CancelAsync), then the
+' The asynchronous calls (BeginX/EndX, XAsync with XCompleted, CancelAsync), then the
 ' error paths the jobs rest on.
 Public Class AsyncAndErrorTests
     Inherits StandInTests
